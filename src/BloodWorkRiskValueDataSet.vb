@@ -1,0 +1,2 @@
+Partial Class BloodWorkRiskValueDataSet
+End Class
