@@ -405,4 +405,19 @@ Partial Public Class FMGrowingSeasonDataset
         xs.Add(dsSchema)
         Return type
     End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+    Public Delegate Sub FMGrowingSeasonRowChangeEventHandler(ByVal sender As Object, ByVal e As FMGrowingSeasonRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+    Public Delegate Sub FMGrowingSeasonCountyRowChangeEventHandler(ByVal sender As Object, ByVal e As FMGrowingSeasonCountyRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+    Public Delegate Sub FMAgencyGrowingSeasonHeaderRowChangeEventHandler(ByVal sender As Object, ByVal e As FMAgencyGrowingSeasonHeaderRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+    Public Delegate Sub FMAgencyGrowingSeasonDetailRowChangeEventHandler(ByVal sender As Object, ByVal e As FMAgencyGrowingSeasonDetailRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+    Public Delegate Sub CountyReadOnlyRowChangeEventHandler(ByVal sender As Object, ByVal e As CountyReadOnlyRowChangeEvent)
 End Class

@@ -479,6 +479,444 @@ Partial Public Class NutritionEducationTopicsDataset
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NETop_ID() As System.Guid
+            Get
+                Return CType(Me(Me.tableNutritionEducationPamphletReadOnly.NETop_IDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableNutritionEducationPamphletReadOnly.NETop_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LA_ID() As System.Guid
+            Get
+                Try 
+                    Return CType(Me(Me.tableNutritionEducationPamphletReadOnly.LA_IDColumn),Global.System.Guid)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LA_ID' in table 'NutritionEducationPamphletReadOnly' is DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNutritionEducationPamphletReadOnly.LA_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Name() As String
+            Get
+                Return CType(Me(Me.tableNutritionEducationPamphletReadOnly.NameColumn),String)
+            End Get
+            Set
+                Me(Me.tableNutritionEducationPamphletReadOnly.NameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Status() As String
+            Get
+                Return CType(Me(Me.tableNutritionEducationPamphletReadOnly.StatusColumn),String)
+            End Get
+            Set
+                Me(Me.tableNutritionEducationPamphletReadOnly.StatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NutritionEducationTopicRow() As NutritionEducationTopicReadOnlyRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_NtrEdPamphlet_NtrEdTopic")),NutritionEducationTopicReadOnlyRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_NtrEdPamphlet_NtrEdTopic"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLA_IDNull() As Boolean
+            Return Me.IsNull(Me.tableNutritionEducationPamphletReadOnly.LA_IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLA_IDNull()
+            Me(Me.tableNutritionEducationPamphletReadOnly.LA_IDColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class NutritionEducationCounselingPointReadOnlyRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableNutritionEducationCounselingPointReadOnly As NutritionEducationCounselingPointReadOnlyDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableNutritionEducationCounselingPointReadOnly = CType(Me.Table,NutritionEducationCounselingPointReadOnlyDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ID() As System.Guid
+            Get
+                Return CType(Me(Me.tableNutritionEducationCounselingPointReadOnly.IDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableNutritionEducationCounselingPointReadOnly.IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NESubTop_ID() As System.Guid
+            Get
+                Return CType(Me(Me.tableNutritionEducationCounselingPointReadOnly.NESubTop_IDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableNutritionEducationCounselingPointReadOnly.NESubTop_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Name() As String
+            Get
+                Return CType(Me(Me.tableNutritionEducationCounselingPointReadOnly.NameColumn),String)
+            End Get
+            Set
+                Me(Me.tableNutritionEducationCounselingPointReadOnly.NameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DisplaySeqNr() As Byte
+            Get
+                Return CType(Me(Me.tableNutritionEducationCounselingPointReadOnly.DisplaySeqNrColumn),Byte)
+            End Get
+            Set
+                Me(Me.tableNutritionEducationCounselingPointReadOnly.DisplaySeqNrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Status() As String
+            Get
+                Return CType(Me(Me.tableNutritionEducationCounselingPointReadOnly.StatusColumn),String)
+            End Get
+            Set
+                Me(Me.tableNutritionEducationCounselingPointReadOnly.StatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NutritionEducationSubTopicRow() As NutritionEducationSubTopicReadOnlyRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_NtrEdCnslPt_NtrEdSubTopic")),NutritionEducationSubTopicReadOnlyRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_NtrEdCnslPt_NtrEdSubTopic"))
+            End Set
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class PamphletItemsReadOnlyRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablePamphletItemsReadOnly As PamphletItemsReadOnlyDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePamphletItemsReadOnly = CType(Me.Table,PamphletItemsReadOnlyDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CategoryID() As System.Guid
+            Get
+                Return CType(Me(Me.tablePamphletItemsReadOnly.CategoryIDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tablePamphletItemsReadOnly.CategoryIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Name() As String
+            Get
+                Return CType(Me(Me.tablePamphletItemsReadOnly.NameColumn),String)
+            End Get
+            Set
+                Me(Me.tablePamphletItemsReadOnly.NameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TypeID() As System.Guid
+            Get
+                Return CType(Me(Me.tablePamphletItemsReadOnly.TypeIDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tablePamphletItemsReadOnly.TypeIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DisplaySeqNr() As Short
+            Get
+                Return CType(Me(Me.tablePamphletItemsReadOnly.DisplaySeqNrColumn),Short)
+            End Get
+            Set
+                Me(Me.tablePamphletItemsReadOnly.DisplaySeqNrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Description() As String
+            Get
+                Return CType(Me(Me.tablePamphletItemsReadOnly.DescriptionColumn),String)
+            End Get
+            Set
+                Me(Me.tablePamphletItemsReadOnly.DescriptionColumn) = value
+            End Set
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class NutritionEducationTopicReadOnlyRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As NutritionEducationTopicReadOnlyRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As NutritionEducationTopicReadOnlyRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As NutritionEducationTopicReadOnlyRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class NutritionEducationSubTopicReadOnlyRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As NutritionEducationSubTopicReadOnlyRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As NutritionEducationSubTopicReadOnlyRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As NutritionEducationSubTopicReadOnlyRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class NutritionEducationPamphletReadOnlyRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As NutritionEducationPamphletReadOnlyRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As NutritionEducationPamphletReadOnlyRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As NutritionEducationPamphletReadOnlyRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class NutritionEducationCounselingPointReadOnlyRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As NutritionEducationCounselingPointReadOnlyRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As NutritionEducationCounselingPointReadOnlyRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As NutritionEducationCounselingPointReadOnlyRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class PamphletItemsReadOnlyRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As PamphletItemsReadOnlyRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As PamphletItemsReadOnlyRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As PamphletItemsReadOnlyRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents the method that will handle the RowChanging, RowChanged, RowDeleting, 
+    '''and RowDeleted events.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub NutritionEducationCounselingPointReadOnlyRowChangeEventHandler(ByVal sender As Object, ByVal e As NutritionEducationCounselingPointReadOnlyRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the method that will handle the RowChanging, RowChanged, RowDeleting, 
+    '''and RowDeleted events.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub NutritionEducationPamphletReadOnlyRowChangeEventHandler(ByVal sender As Object, ByVal e As NutritionEducationPamphletReadOnlyRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the method that will handle the RowChanging, RowChanged, RowDeleting, 
+    '''and RowDeleted events.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub NutritionEducationSubTopicReadOnlyRowChangeEventHandler(ByVal sender As Object, ByVal e As NutritionEducationSubTopicReadOnlyRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the method that will handle the RowChanging, RowChanged, RowDeleting, 
+    '''and RowDeleted events.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub NutritionEducationTopicReadOnlyRowChangeEventHandler(ByVal sender As Object, ByVal e As NutritionEducationTopicReadOnlyRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the method that will handle the RowChanging, RowChanged, RowDeleting, 
+    '''and RowDeleted events.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub PamphletItemsReadOnlyRowChangeEventHandler(ByVal sender As Object, ByVal e As PamphletItemsReadOnlyRowChangeEvent)
 End Class
