@@ -17,3 +17,41 @@ CREATE TABLE ForwardFacingID (
     InsertStfpID uniqueidentifier NOT NULL,
     FOREIGN KEY (Cln_ID) REFERENCES Clinic (ID)
 );
+
+CREATE TABLE Organization (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    Name varchar(50) NOT NULL,
+    OrganizationTypeCd varchar(4) NOT NULL,
+    BusinessAreaCode varchar(3) NULL,
+    BusinessPhoneNr varchar(7) NULL,
+    BusinessPhoneExt varchar(5) NULL,
+    FaxAreaCode varchar(3) NULL,
+    FaxPhoneNumber varchar(7) NULL,
+    EmailAddress varchar(50) NULL,
+    WICUseCd varchar(4) NULL,
+    AttentionNm varchar(40) NULL,
+    StreetAddrLine1 varchar(30) NULL,
+    StreetAddrLine2 varchar(30) NULL,
+    POBox varchar(10) NULL,
+    Suite varchar(5) NULL,
+    City varchar(30) NOT NULL,
+    State varchar(2) NOT NULL,
+    ZipCode varchar(5) NOT NULL,
+    ZipPlus4 varchar(4) NULL,
+    CountyNm varchar(13) NOT NULL,
+    Status varchar(1) NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyStfpID uniqueidentifier NOT NULL,
+    ModifyDt datetime NOT NULL
+);
+
+CREATE TABLE ClinicOrganization (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    Cln_ID uniqueidentifier NOT NULL,
+    Org_ID uniqueidentifier NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    FOREIGN KEY (Cln_ID) REFERENCES Clinic (ID),
+    FOREIGN KEY (Org_ID) REFERENCES Organization (ID)
+);

@@ -1,12 +1,6 @@
 <Collection("Database")>
 Public Class DataUtilityTests
 
-    Private Shared Function NewClinic() As Guid
-        Dim id As Guid = Guid.NewGuid()
-        Sql.Execute("INSERT INTO Clinic (ID) VALUES (@p0)", id)
-        Return id
-    End Function
-
     <Fact>
     Public Sub GetFIsByFI_IDs_RunsTheLookupProcedure()
         Dim first As Guid = Guid.NewGuid(), second As Guid = Guid.NewGuid()
@@ -20,8 +14,8 @@ Public Class DataUtilityTests
 
     <Fact>
     Public Sub UpdateFINumbersIssued_StoresTheClinicsCount()
-        Dim clinic As Guid = NewClinic()
-        Dim other As Guid = NewClinic()
+        Dim clinic As Guid = Sql.NewClinic()
+        Dim other As Guid = Sql.NewClinic()
 
         Call New DataUtility().UpdateFINumbersIssued(clinic, 3)
 
@@ -53,7 +47,7 @@ Public Class DataUtilityTests
 
     <Fact>
     Public Sub SaveClinicRoster_ReturnsHowManyIDsWereMade()
-        Dim clinic As Guid = NewClinic()
+        Dim clinic As Guid = Sql.NewClinic()
 
         Dim made As Integer = New DataUtility().SaveClinicRoster("Roster", 4, clinic, Guid.NewGuid())
 

@@ -44,6 +44,13 @@ Public Module Sql
         End Using
     End Function
 
+    ''' <summary>A new clinic row, for rows that refer to a clinic.</summary>
+    Public Function NewClinic() As Guid
+        Dim id As Guid = Guid.NewGuid()
+        Execute("INSERT INTO Clinic (ID) VALUES (@p0)", id)
+        Return id
+    End Function
+
     Private Function Prepare(connection As SqlConnection, sql As String, values As Object()) As SqlCommand
         connection.Open()
         Dim command As SqlCommand = connection.CreateCommand()
