@@ -55,3 +55,67 @@ CREATE TABLE ClinicOrganization (
     FOREIGN KEY (Cln_ID) REFERENCES Clinic (ID),
     FOREIGN KEY (Org_ID) REFERENCES Organization (ID)
 );
+
+-- Nutrition education: topics, their subtopics and pamphlets, the subtopics' counseling points, classes.
+CREATE TABLE NutritionEducationTopic (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    Name varchar(50) NOT NULL,
+    InfantIn bit NOT NULL,
+    ChildIn bit NULL,
+    PregnantIn bit NOT NULL,
+    BreastfeedingIn bit NOT NULL,
+    NotBreastfeedingIn bit NOT NULL,
+    DisplaySeqNr tinyint NOT NULL,
+    Status varchar(1) NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyStfpID uniqueidentifier NOT NULL,
+    ModifyDt datetime NOT NULL
+);
+
+CREATE TABLE NutritionEducationSubTopic (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    NETop_ID uniqueidentifier NOT NULL,
+    Name varchar(50) NOT NULL,
+    DisplaySeqNr tinyint NOT NULL,
+    Status varchar(1) NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyStfpID uniqueidentifier NOT NULL,
+    ModifyDt datetime NOT NULL,
+    FOREIGN KEY (NETop_ID) REFERENCES NutritionEducationTopic (ID)
+);
+
+CREATE TABLE NutritionEducationCounselingPoint (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    NESubTop_ID uniqueidentifier NOT NULL,
+    Name varchar(50) NOT NULL,
+    DisplaySeqNr tinyint NOT NULL,
+    Status varchar(1) NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyStfpID uniqueidentifier NOT NULL,
+    ModifyDt datetime NOT NULL,
+    FOREIGN KEY (NESubTop_ID) REFERENCES NutritionEducationSubTopic (ID)
+);
+
+CREATE TABLE NutritionEducationPamphlet (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    NETop_ID uniqueidentifier NOT NULL,
+    LA_ID uniqueidentifier NULL,
+    Name varchar(50) NOT NULL,
+    Status varchar(1) NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyStfpID uniqueidentifier NOT NULL,
+    ModifyDt datetime NOT NULL,
+    FOREIGN KEY (NETop_ID) REFERENCES NutritionEducationTopic (ID)
+);
+
+CREATE TABLE NutritionEducationClass (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    LA_ID uniqueidentifier NULL,
+    Name varchar(65) NOT NULL,
+    DisplaySeqNr smallint NOT NULL,
+    Status varchar(1) NOT NULL
+);
