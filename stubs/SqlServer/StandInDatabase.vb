@@ -9,7 +9,6 @@ Friend Class StandInDatabase
     Friend ReadOnly Gate As New Object()
 
     Private ReadOnly connection As SqliteConnection
-    Private ReadOnly declaredTypes As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
 
     Friend Sub New(databasePath As String)
         Dim builder As New SqliteConnectionStringBuilder With {.DataSource = If(databasePath, ":memory:"), .ForeignKeys = True}
@@ -18,17 +17,6 @@ Friend Class StandInDatabase
         If CInt(Scalar("SELECT count(*) FROM sqlite_master")) = 0 Then
             Run(WithSqlServerCollation(File.ReadAllText(Path.Combine(AppContext.BaseDirectory, "Schema.sql"))))
         End If
-        For Each table As String In ReadColumn("SELECT name FROM sqlite_master WHERE type = 'table'")
-            Using command As SqliteCommand = connection.CreateCommand()
-                command.CommandText = "SELECT name, type FROM pragma_table_info(@table)"
-                command.Parameters.AddWithValue("@table", table)
-                Using reader As SqliteDataReader = command.ExecuteReader()
-                    While reader.Read()
-                        declaredTypes(table & "." & reader.GetString(0)) = reader.GetString(1)
-                    End While
-                End Using
-            End Using
-        Next
     End Sub
 
     ''' <summary>
@@ -74,11 +62,21 @@ Friend Class StandInDatabase
             Dim declared As String = Nothing
             Dim origin As DataRow = schema.Rows(ordinal)
             If Not IsDBNull(origin("BaseTableName")) AndAlso Not IsDBNull(origin("BaseColumnName")) Then
-                declaredTypes.TryGetValue(origin("BaseTableName").ToString() & "." & origin("BaseColumnName").ToString(), declared)
+                declared = DeclaredType(origin("BaseTableName").ToString(), origin("BaseColumnName").ToString())
             End If
             result.Columns.Add(ColumnInfo.Describe(reader.GetName(ordinal), declared, result.Rows, ordinal))
         Next
         Return result
+    End Function
+
+    ''' <summary>The type a table's column was declared with, as written in its CREATE TABLE.</summary>
+    Private Function DeclaredType(table As String, column As String) As String
+        Using command As SqliteCommand = connection.CreateCommand()
+            command.CommandText = "SELECT type FROM pragma_table_info(@table) WHERE name = @column COLLATE NOCASE"
+            command.Parameters.AddWithValue("@table", table)
+            command.Parameters.AddWithValue("@column", column)
+            Return TryCast(command.ExecuteScalar(), String)
+        End Using
     End Function
 
     ''' <summary>
@@ -124,19 +122,6 @@ Friend Class StandInDatabase
             command.CommandText = sql
             Return command.ExecuteScalar()
         End Using
-    End Function
-
-    Private Function ReadColumn(sql As String) As List(Of String)
-        Dim values As New List(Of String)
-        Using command As SqliteCommand = connection.CreateCommand()
-            command.CommandText = sql
-            Using reader As SqliteDataReader = command.ExecuteReader()
-                While reader.Read()
-                    values.Add(reader.GetString(0))
-                End While
-            End Using
-        End Using
-        Return values
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
