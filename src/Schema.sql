@@ -119,3 +119,13 @@ CREATE TABLE NutritionEducationClass (
     DisplaySeqNr smallint NOT NULL,
     Status varchar(1) NOT NULL
 );
+
+-- NutritionEducationTopicsDataset
+CREATE TABLE PamphletItem (
+    CategoryID uniqueidentifier NOT NULL,
+    Name varchar(50) NOT NULL,
+    TypeID uniqueidentifier NOT NULL,
+    DisplaySeqNr smallint NOT NULL,
+    Description varchar(100) NOT NULL,
+    PRIMARY KEY (CategoryID, TypeID)
+);
