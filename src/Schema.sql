@@ -119,3 +119,45 @@ CREATE TABLE NutritionEducationClass (
     DisplaySeqNr smallint NOT NULL,
     Status varchar(1) NOT NULL
 );
+
+-- SignaturePadDataset
+CREATE TABLE SignaturePadPrompt (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    SignatureTypeCd varchar(4) NOT NULL,
+    OutputLanguageCd varchar(4) NOT NULL,
+    DisplayText varchar(500) NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyStfpID uniqueidentifier NOT NULL,
+    ModifyDt datetime NOT NULL,
+    RecordedDt datetimeoffset NOT NULL,
+    EffectiveDt datetimeoffset NOT NULL,
+    EndDt datetimeoffset NULL
+);
+
+-- WaitlistDataset
+CREATE TABLE WaitListCriteria (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    LA_ID uniqueidentifier NULL,
+    InfantIn bit NOT NULL,
+    ChildIn bit NOT NULL,
+    ChildAgeCd varchar(4) NULL,
+    PregnantIn bit NOT NULL,
+    BreastfeedingIn bit NOT NULL,
+    NotBreastfeedingIn bit NOT NULL,
+    IncomeLevelNr smallint NULL,
+    Priority1In bit NOT NULL,
+    Priority2In bit NOT NULL,
+    Priority3In bit NOT NULL,
+    Priority4In bit NOT NULL,
+    Priority5In bit NOT NULL,
+    Priority6In bit NOT NULL,
+    Priority7In bit NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyStfpID uniqueidentifier NOT NULL,
+    ModifyDt datetime NOT NULL,
+    RecordedDt datetimeoffset NOT NULL,
+    EffectiveDt datetimeoffset NOT NULL,
+    EndDt datetimeoffset NULL
+);
