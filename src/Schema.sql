@@ -128,6 +128,8 @@ CREATE TABLE PamphletItem (
     DisplaySeqNr smallint NOT NULL,
     Description varchar(100) NOT NULL,
     PRIMARY KEY (CategoryID, TypeID)
+);
+
 -- SignaturePadDataset
 CREATE TABLE SignaturePadPrompt (
     ID uniqueidentifier NOT NULL PRIMARY KEY,
