@@ -119,3 +119,51 @@ CREATE TABLE NutritionEducationClass (
     DisplaySeqNr smallint NOT NULL,
     Status varchar(1) NOT NULL
 );
+
+-- SurveyDataset (SurveyReadonlyDataset reads the same tables): surveys, their questions and the questions' answers;
+-- SurveyResponse holds one row per answer a respondent chose, from which the SELECTs count respondents and responses.
+CREATE TABLE Survey (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    LA_ID uniqueidentifier NULL,
+    Cln_ID uniqueidentifier NULL,
+    TitleDc varchar(50) NOT NULL,
+    Status varchar(1) NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyStfpID uniqueidentifier NOT NULL,
+    ModifyDt datetime NOT NULL,
+    BeginDt datetimeoffset NULL,
+    EndDt datetimeoffset NULL
+);
+
+CREATE TABLE Question (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    Sur_ID uniqueidentifier NOT NULL,
+    QuestionNr smallint NOT NULL,
+    SingleAnsIn bit NULL,
+    Description varchar(250) NOT NULL,
+    Status varchar(1) NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyStfpID uniqueidentifier NOT NULL,
+    ModifyDt datetime NOT NULL,
+    FOREIGN KEY (Sur_ID) REFERENCES Survey (ID)
+);
+
+CREATE TABLE Answer (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    Qst_ID uniqueidentifier NOT NULL,
+    AnswerNr smallint NOT NULL,
+    AnswerDc varchar(50) NULL,
+    Status varchar(1) NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    FOREIGN KEY (Qst_ID) REFERENCES Question (ID)
+);
+
+CREATE TABLE SurveyResponse (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    Ans_ID uniqueidentifier NOT NULL,
+    RespondentID uniqueidentifier NOT NULL,
+    FOREIGN KEY (Ans_ID) REFERENCES Answer (ID)
+);
