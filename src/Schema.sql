@@ -119,3 +119,66 @@ CREATE TABLE NutritionEducationClass (
     DisplaySeqNr smallint NOT NULL,
     Status varchar(1) NOT NULL
 );
+
+-- FMGrowingSeasonDataset: farmers' market growing seasons, their counties, agency headers and details; counties by state.
+CREATE TABLE FMGrowingSeason (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    ChecksPerBookNr tinyint NOT NULL,
+    PricePerCheckAmt decimal(10,2) NOT NULL,
+    BooksPerBoxNr smallint NOT NULL,
+    BudgetAmt decimal(10,2) NULL,
+    RedemptionPercent decimal(5,2) NULL,
+    DeclinePercent decimal(5,2) NULL,
+    EstimatedAmt decimal(10,2) NULL,
+    EstimatedPartCount int NULL,
+    ProcessIn bit NOT NULL,
+    PregnantIn bit NOT NULL,
+    BreastfeedingIn bit NOT NULL,
+    NotBreastfeedingIn bit NOT NULL,
+    Infant_6to8In bit NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyStfpID uniqueidentifier NOT NULL,
+    ModifyDt datetime NOT NULL,
+    Status varchar(1) NOT NULL,
+    EstimatedDt datetimeoffset NULL,
+    ProcessDt datetimeoffset NULL,
+    SeasonStartDt datetimeoffset NOT NULL,
+    SeasonEndDt datetimeoffset NOT NULL,
+    Infant_9to11In bit NOT NULL,
+    Child_12to17In bit NOT NULL,
+    Child_18to23In bit NOT NULL,
+    Child_24to35In bit NOT NULL,
+    Child_36to47In bit NOT NULL,
+    Child_48to60In bit NOT NULL
+);
+
+CREATE TABLE FMGrowingSeasonCounty (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    FMGS_ID uniqueidentifier NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    Insertdt datetime NOT NULL,
+    CountyNr int NOT NULL,
+    FOREIGN KEY (FMGS_ID) REFERENCES FMGrowingSeason (ID)
+);
+
+CREATE TABLE FMAgencyGrowingSeasonHeader (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    FMGS_ID uniqueidentifier NOT NULL,
+    LA_ID uniqueidentifier NOT NULL,
+    FOREIGN KEY (FMGS_ID) REFERENCES FMGrowingSeason (ID)
+);
+
+CREATE TABLE FMAgencyGrowingSeasonDetail (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    FMAGSH_ID uniqueidentifier NOT NULL,
+    StartingCouponNr int NULL,
+    EndingCouponNr int NULL,
+    FOREIGN KEY (FMAGSH_ID) REFERENCES FMAgencyGrowingSeasonHeader (ID)
+);
+
+CREATE TABLE County (
+    CountyNr int NOT NULL,
+    CountyNm varchar(13) NOT NULL,
+    State varchar(2) NOT NULL
+);
