@@ -119,3 +119,63 @@ CREATE TABLE NutritionEducationClass (
     DisplaySeqNr smallint NOT NULL,
     Status varchar(1) NOT NULL
 );
+
+-- BFPCSetupDataset: breastfeeding peer counselors, their details, and the participants each one counts.
+CREATE TABLE BFPeerCounselor (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    Stfp_ID uniqueidentifier NOT NULL,
+    LanguageCd varchar(4) NULL,
+    EducationLevelCd varchar(4) NULL,
+    BreastFeedingEdCd varchar(4) NULL,
+    PrimaryAreaCode varchar(3) NULL,
+    PrimaryPhoneNr varchar(7) NULL,
+    PrimaryPhoneTypeCd varchar(4) NULL,
+    AlternateAreaCode varchar(3) NULL,
+    AlternatePhoneNr varchar(7) NULL,
+    AlternatePhoneTypeCd varchar(4) NULL,
+    City varchar(30) NULL,
+    ZipCode varchar(5) NOT NULL,
+    Notes varchar(200) NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyStfpID uniqueidentifier NOT NULL,
+    ModifyDt datetime NOT NULL,
+    RecordedDt datetimeoffset NOT NULL
+);
+
+CREATE TABLE BFPeerCounselorDetail (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    BFPeerCounselor_ID uniqueidentifier NOT NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL,
+    ModifyStfpID uniqueidentifier NOT NULL,
+    ModifyDt datetime NOT NULL,
+    EffectiveDt datetimeoffset NULL,
+    DeactivationDt datetimeoffset NULL,
+    FOREIGN KEY (BFPeerCounselor_ID) REFERENCES BFPeerCounselor (ID)
+);
+
+CREATE TABLE BFPCContact (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    BFPC_ID uniqueidentifier NOT NULL,
+    FOREIGN KEY (BFPC_ID) REFERENCES BFPeerCounselor (ID)
+);
+
+-- BloodWorkRiskValueDataSet: hemoglobin and hematocrit risk levels (one decimal place) by altitude and smoking.
+CREATE TABLE BloodRiskValue (
+    ID uniqueidentifier NOT NULL PRIMARY KEY,
+    BloodCd varchar(4) NOT NULL,
+    AltitudeCd varchar(4) NOT NULL,
+    SmokingCd varchar(4) NULL,
+    FirstTrimesterLevelNr decimal(4,1) NOT NULL,
+    SecondTrimesterLevelNr decimal(4,1) NOT NULL,
+    ThirdTrimesterLevelNr decimal(4,1) NOT NULL,
+    PPUnder15LevelNr decimal(4,1) NOT NULL,
+    PPUnder18LevelNr decimal(4,1) NOT NULL,
+    PPOver18LevelNr decimal(4,1) NOT NULL,
+    InfantUnder1YearNr decimal(4,1) NULL,
+    InfantUnder2YearNr decimal(4,1) NULL,
+    InfantUnder5YearNr decimal(4,1) NULL,
+    InsertStfpID uniqueidentifier NOT NULL,
+    InsertDt datetime NOT NULL
+);
