@@ -61,7 +61,7 @@ CREATE TABLE NutritionEducationTopic (
     ID uniqueidentifier NOT NULL PRIMARY KEY,
     Name varchar(50) NOT NULL,
     InfantIn bit NOT NULL,
-    ChildIn bit NULL,
+    ChildIn bit NOT NULL,
     PregnantIn bit NOT NULL,
     BreastfeedingIn bit NOT NULL,
     NotBreastfeedingIn bit NOT NULL,

@@ -16,7 +16,6 @@ Public Class NEReadonlyDatasetTests
 
         Dim topicRow = data.NETopicReadOnly.FindByID(topic)
         Assert.Equal("Breakfast", topicRow.Name)
-        Assert.True(topicRow.IsChildInNull())
         Assert.Equal(subTopic, Assert.Single(topicRow.GetNESubTopicReadOnlyRows()).ID)
         Assert.Equal(point, Assert.Single(topicRow.GetNESubTopicReadOnlyRows()(0).GetNECounselingPointReadOnlyRows()).ID)
         Assert.Equal("Choose whole grain", data.NECounselingPointReadOnly.FindByID(point).Name)
@@ -33,11 +32,11 @@ Public Module NutritionEducationRows
 
     Private ReadOnly Stamp As New Date(2024, 5, 1, 9, 30, 0)
 
-    ''' <summary>A topic for infants and pregnant women, ChildIn left null.</summary>
+    ''' <summary>A topic for infants and pregnant women.</summary>
     Public Function Topic(name As String) As Guid
         Dim id As Guid = Guid.NewGuid()
         Sql.Execute("INSERT INTO NutritionEducationTopic (ID, Name, InfantIn, ChildIn, PregnantIn, BreastfeedingIn, NotBreastfeedingIn, DisplaySeqNr, Status, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt) " &
-            "VALUES (@p0, @p1, @p2, NULL, @p3, @p4, @p5, @p6, 'A', @p7, @p8, @p7, @p8)", id, name, True, True, False, False, CByte(1), Guid.NewGuid(), Stamp)
+            "VALUES (@p0, @p1, @p2, @p3, @p2, @p3, @p3, @p4, 'A', @p5, @p6, @p5, @p6)", id, name, True, False, CByte(1), Guid.NewGuid(), Stamp)
         Return id
     End Function
 
