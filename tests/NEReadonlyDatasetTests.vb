@@ -8,8 +8,8 @@ Public Class NEReadonlyDatasetTests
         Dim point As Guid = NutritionEducationRows.CounselingPoint(subTopic, "Choose whole grain")
         Dim pamphlet As Guid = NutritionEducationRows.Pamphlet(topic, "Morning meals")
         Dim nutritionClass As Guid = Guid.NewGuid()
-        Sql.Execute("INSERT INTO NutritionEducationClass (ID, LA_ID, Name, DisplaySeqNr, Status) VALUES (@p0, NULL, @p1, @p2, 'A')",
-            nutritionClass, "Cooking on a budget", CShort(300))
+        Sql.Execute("INSERT INTO NutritionEducationClass (ID, LA_ID, Name, DisplaySeqNr, Status) VALUES (@p0, NULL, @p1, @p2, @p3)",
+            nutritionClass, "Cooking on a budget", CShort(300), "A")
 
         Dim data As New NEReadonlyDataset()
         data.FillNutritionEducationDataset()
@@ -36,21 +36,21 @@ Public Module NutritionEducationRows
     Public Function Topic(name As String) As Guid
         Dim id As Guid = Guid.NewGuid()
         Sql.Execute("INSERT INTO NutritionEducationTopic (ID, Name, InfantIn, ChildIn, PregnantIn, BreastfeedingIn, NotBreastfeedingIn, DisplaySeqNr, Status, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt) " &
-            "VALUES (@p0, @p1, @p2, @p3, @p2, @p3, @p3, @p4, 'A', @p5, @p6, @p5, @p6)", id, name, True, False, CByte(1), Guid.NewGuid(), Stamp)
+            "VALUES (@p0, @p1, @p2, @p3, @p2, @p3, @p3, @p4, @p5, @p6, @p7, @p6, @p7)", id, name, True, False, CByte(1), "A", Guid.NewGuid(), Stamp)
         Return id
     End Function
 
     Public Function SubTopic(topicID As Guid, name As String) As Guid
         Dim id As Guid = Guid.NewGuid()
         Sql.Execute("INSERT INTO NutritionEducationSubTopic (ID, NETop_ID, Name, DisplaySeqNr, Status, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt) " &
-            "VALUES (@p0, @p1, @p2, @p3, 'A', @p4, @p5, @p4, @p5)", id, topicID, name, CByte(2), Guid.NewGuid(), Stamp)
+            "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p5, @p6)", id, topicID, name, CByte(2), "A", Guid.NewGuid(), Stamp)
         Return id
     End Function
 
     Public Function CounselingPoint(subTopicID As Guid, name As String) As Guid
         Dim id As Guid = Guid.NewGuid()
         Sql.Execute("INSERT INTO NutritionEducationCounselingPoint (ID, NESubTop_ID, Name, DisplaySeqNr, Status, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt) " &
-            "VALUES (@p0, @p1, @p2, @p3, 'A', @p4, @p5, @p4, @p5)", id, subTopicID, name, CByte(3), Guid.NewGuid(), Stamp)
+            "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p5, @p6)", id, subTopicID, name, CByte(3), "A", Guid.NewGuid(), Stamp)
         Return id
     End Function
 
@@ -58,7 +58,7 @@ Public Module NutritionEducationRows
     Public Function Pamphlet(topicID As Guid, name As String) As Guid
         Dim id As Guid = Guid.NewGuid()
         Sql.Execute("INSERT INTO NutritionEducationPamphlet (ID, NETop_ID, LA_ID, Name, Status, InsertStfpID, InsertDt, ModifyStfpID, ModifyDt) " &
-            "VALUES (@p0, @p1, NULL, @p2, 'A', @p3, @p4, @p3, @p4)", id, topicID, name, Guid.NewGuid(), Stamp)
+            "VALUES (@p0, @p1, NULL, @p2, @p3, @p4, @p5, @p4, @p5)", id, topicID, name, "A", Guid.NewGuid(), Stamp)
         Return id
     End Function
 

@@ -78,7 +78,7 @@ Public Class SignaturePadDatasetTests
         deleted.Delete()
         data.SaveSignaturePadDataset()
 
-        Assert.Equal(1, CInt(Sql.Scalar("SELECT count(*) FROM SignaturePadPrompt WHERE ID = @p0 AND OutputLanguageCd = 'VI'", added.ID)))
+        Assert.Equal(1, CInt(Sql.Scalar("SELECT count(*) FROM SignaturePadPrompt WHERE ID = @p0 AND OutputLanguageCd = @p1", added.ID, "VI")))
         Assert.Equal("Sign below", CStr(Sql.Scalar("SELECT DisplayText FROM SignaturePadPrompt WHERE ID = @p0", changed.ID)))
         Assert.Equal(ending.ToString("o"), CType(Sql.Scalar("SELECT EndDt FROM SignaturePadPrompt WHERE ID = @p0", changed.ID), DateTimeOffset).ToString("o"))
         Assert.Equal(0, CInt(Sql.Scalar("SELECT count(*) FROM SignaturePadPrompt WHERE ID = @p0", deletedID)))
