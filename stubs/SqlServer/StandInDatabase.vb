@@ -55,7 +55,6 @@ Friend Class StandInDatabase
             reader.GetValues(values)
             result.Rows.Add(values)
         End While
-        result.RecordsAffected = result.Rows.Count
         result.Columns = New List(Of ColumnInfo)
         Dim schema As DataTable = reader.GetSchemaTable()
         For ordinal As Integer = 0 To reader.FieldCount - 1
