@@ -11,10 +11,12 @@ Public Class DataUtility
         sqlCmd.Parameters.Add(New SqlParameter("@FI_Ids", SqlDbType.VarChar, 10000))
         sqlCmd.Parameters("@FI_Ids").Value = FI_IDs
 
-        sqlConn.Open()
-        sqlCmd.ExecuteNonQuery()
-
-        sqlConn.Close()
+        Try
+            sqlConn.Open()
+            sqlCmd.ExecuteNonQuery()
+        Finally
+            sqlConn.Close()
+        End Try
 
 
     End Sub
