@@ -83,7 +83,7 @@ Public Class DataUtility
         Dim connection As New SqlConnection(My.Settings.WICConnectionString)
 
         Try
-            '#7086 Procedure updated to return the count of number of rows inserted
+            ' The procedure returns the count of number of rows inserted
             Using command As SqlCommand = connection.CreateCommand
                 command.CommandType = CommandType.StoredProcedure
                 command.CommandText = "usp_SaveForwardFacingIDForClinicRoster"
