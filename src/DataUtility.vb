@@ -1,8 +1,6 @@
 Imports System.Data.SqlClient
 Public Class DataUtility
     Public Sub GetFIsByFI_IDs(ByVal FI_IDs As String)
-        Dim response As String = String.Empty
-
         Dim sqlConn As New SqlConnection
         sqlConn.ConnectionString = My.Settings.WICConnectionString
         Dim sqlCmd As SqlCommand = sqlConn.CreateCommand
