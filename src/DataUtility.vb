@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Public Class DataUtility
-    Public Sub GetFIsByFI_IDs(ByVal FI_IDs As String)
+    Public Function GetFIsByFI_IDs(ByVal FI_IDs As String) As DataTable
         Dim sqlConn As New SqlConnection
         sqlConn.ConnectionString = My.Settings.WICConnectionString
         Dim sqlCmd As SqlCommand = sqlConn.CreateCommand
@@ -8,16 +8,17 @@ Public Class DataUtility
         sqlCmd.CommandText = "dbo.usp_GetFIsByIDs"
         sqlCmd.Parameters.Add(New SqlParameter("@FI_Ids", SqlDbType.VarChar, 10000))
         sqlCmd.Parameters("@FI_Ids").Value = FI_IDs
+        Dim fis As New DataTable
 
         Try
             sqlConn.Open()
-            sqlCmd.ExecuteNonQuery()
+            fis.Load(sqlCmd.ExecuteReader())
         Finally
             sqlConn.Close()
         End Try
 
-
-    End Sub
+        Return fis
+    End Function
 
     Public Sub UpdateFINumbersIssued(ByVal clinicId As Guid, ByVal numberFIsIssued As Byte)
         Dim connection As New SqlConnection(My.Settings.WICConnectionString)

@@ -2,14 +2,16 @@
 Public Class DataUtilityTests
 
     <Fact>
-    Public Sub GetFIsByFI_IDs_RunsTheLookupProcedure()
-        Dim first As Guid = Guid.NewGuid(), second As Guid = Guid.NewGuid()
+    Public Sub GetFIsByFI_IDs_ReturnsTheListedFIs()
+        Dim first As Guid = Guid.NewGuid(), second As Guid = Guid.NewGuid(), unlisted As Guid = Guid.NewGuid()
         Sql.Execute("INSERT INTO FoodInstrument (ID) VALUES (@p0)", first)
         Sql.Execute("INSERT INTO FoodInstrument (ID) VALUES (@p0)", second)
+        Sql.Execute("INSERT INTO FoodInstrument (ID) VALUES (@p0)", unlisted)
 
-        Dim failure As Exception = Record.Exception(Sub() Call New DataUtility().GetFIsByFI_IDs(first.ToString() & "," & second.ToString()))
+        Dim fis As DataTable = New DataUtility().GetFIsByFI_IDs(first.ToString() & "," & second.ToString())
 
-        Assert.Null(failure)
+        Dim ids = fis.Rows.Cast(Of DataRow)().Select(Function(row) row("ID").ToString().ToLowerInvariant()).OrderBy(Function(id) id).ToList()
+        Assert.Equal({first.ToString(), second.ToString()}.OrderBy(Function(id) id).ToList(), ids)
     End Sub
 
     <Fact>
