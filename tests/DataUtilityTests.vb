@@ -10,8 +10,7 @@ Public Class DataUtilityTests
 
         Dim fis As DataTable = New DataUtility().GetFIsByFI_IDs(first.ToString() & "," & second.ToString())
 
-        Dim ids = fis.Rows.Cast(Of DataRow)().Select(Function(row) row("ID").ToString().ToLowerInvariant()).OrderBy(Function(id) id).ToList()
-        Assert.Equal({first.ToString(), second.ToString()}.OrderBy(Function(id) id).ToList(), ids)
+        Assert.Equal({first, second}.OrderBy(Function(id) id), fis.Rows.Cast(Of DataRow)().Select(Function(row) CType(row("ID"), Guid)).OrderBy(Function(id) id))
     End Sub
 
     <Fact>
